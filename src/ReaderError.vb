@@ -75,7 +75,7 @@ Public Class ReaderError
       ENAME_TextBox.Text = dr.Item("ENAME").ToString
       JOB_TextBox.Text = dr.Item("JOB").ToString
       MGR_TextBox.Text = dr.Item("MGR").ToString
-      HIREDATE_DateTimePicker.Text = dr.Item("HIREDATE").ToString
+      HIREDATE_DateTimePicker.Value = dr.Item("HIREDATE")
       SAL_TextBox.Text = dr.Item("SAL").ToString
       COMM_TextBox.Text = dr.Item("COMM").ToString
       DEPTNO_TextBox.Text = dr.Item("DEPTNO").ToString

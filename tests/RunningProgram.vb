@@ -36,7 +36,7 @@ Public Class RunningProgram
 		Dim form As Form = Nothing
 		Wait(Function()
 				 form = Find(name)
-				 Return form IsNot Nothing AndAlso form.IsHandleCreated
+				 Return form IsNot Nothing AndAlso form.IsHandleCreated AndAlso Read(form, Function() form.Visible)
 			 End Function, name & " did not open")
 		Return form
 	End Function
@@ -88,11 +88,17 @@ Public Class RunningProgram
 		Return value
 	End Function
 
+	' Each dialog's own message loop ends before the form under it is closed.
 	Public Sub Dispose() Implements IDisposable.Dispose
 		For Each form As Form In Application.OpenForms.Cast(Of Form).Reverse().ToList()
-			form.BeginInvoke(Sub() form.Close())
-			Wait(Function() Not Application.OpenForms.Cast(Of Form).Contains(form), form.Name & " did not close")
+			If TypeOf form Is Login Then
+				form.BeginInvoke(Sub() form.Close())
+				WaitUntilDisposed(form)
+			ElseIf form IsNot Window Then
+				Message()
+			End If
 		Next
+		Window.BeginInvoke(Sub() Window.Close())
 		Assert.True(_ui.Join(20000), "the program did not end")
 	End Sub
 End Class
