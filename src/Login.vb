@@ -26,7 +26,7 @@ Public Class Login
 			Dim builder As New OracleConnectionStringBuilder
 			builder.DataSource = Server_TextBox.Text.Trim
 			builder.UserID = Username_TextBox.Text.Trim
-			builder.Password = Password_TextBox.Text.Trim
+			builder.Password = Password_TextBox.Text
 			_cn.ConnectionString = builder.ConnectionString
 
 			_cn.Open()

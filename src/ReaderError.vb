@@ -54,7 +54,9 @@ Public Class ReaderError
       sql = "SELECT * FROM scott.EMP " + Sql_TextBox.Text.Trim()
 
       Using cmd As OracleCommand = New OracleCommand(sql, Me.cn)
+        Dim previous As OracleDataReader = dr
         dr = cmd.ExecuteReader
+        If Not previous Is Nothing Then previous.Close()
       End Using
 
       ret = getRecord(dr)

@@ -99,6 +99,10 @@ Public Class OracleDataReader
 		Return _position < _rows.Count
 	End Function
 
+	Public Sub Close()
+		_rows.Clear()
+	End Sub
+
 	Default Public ReadOnly Property Item(ByVal name As String) As Object
 		Get
 			If _position < 0 OrElse _position >= _rows.Count Then
